@@ -365,7 +365,7 @@ Public Class hosts_addhostjob
     ''' GetCurrentDateTime.
     ''' </summary>
     Public Function GetNextAgentSchedule() As DateTime
-        Dim dtCurrent As DateTime = Passwordstate.Common.GetCurrentDateTime
+        Dim dtCurrent As DateTime = Passwordstate.Common.GetCurrentDateTime.Date
         Dim dt As DateTime
         Dim dtReturn As DateTime
 
