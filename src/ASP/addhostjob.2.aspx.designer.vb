@@ -6,87 +6,6 @@ Namespace ASP
 Partial Public Class hosts_addhostjob_aspx
     Inherits Global.hosts_addhostjob
 
-    '''<summary>
-    '''Div2 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents Div2 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
-    '''<summary>
-    '''PopulateTagWithOU control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents PopulateTagWithOU As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''RemoteConnectionType control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents RemoteConnectionType As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''RemoteConnectionPortNumber control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents RemoteConnectionPortNumber As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''HostNotFound control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents HostNotFound As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''Div3 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents Div3 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
-    '''<summary>
-    '''ADOU control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents ADOU As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''AddButton control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents AddButton As Global.System.Web.UI.WebControls.LinkButton
-
-    '''<summary>
-    '''LookupButton control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents LookupButton As Global.System.Web.UI.WebControls.LinkButton
-
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlDiv2() As HtmlGenericControl
         Dim ctrl As New HtmlGenericControl("div")
@@ -282,7 +201,7 @@ Partial Public Class hosts_addhostjob_aspx
         ctrl.ID = "LookupButton"
         ctrl.CssClass = "stLink2"
         ctrl.CausesValidation = False
-        ctrl.OnClientClick = "LookupOUs();"
+        ctrl.OnClientClick = "return OpenADDomainOUTreeViewWindow();"
         Dim textLiteral As LiteralControl = __BuildControl__control64()
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(textLiteral)

@@ -9,36 +9,6 @@ Namespace ASP
     Partial Public Class hosts_addhostjob_aspx
         Inherits Global.hosts_addhostjob
 
-        '''<summary>
-        '''Interval control.
-        '''</summary>
-        Protected WithEvents Interval As Global.System.Web.UI.WebControls.RadioButtonList
-
-        '''<summary>
-        '''DailyDiv control.
-        '''</summary>
-        Protected WithEvents DailyDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
-        '''<summary>
-        '''DayOfWeek control.
-        '''</summary>
-        Protected WithEvents DayOfWeek As Global.System.Web.UI.WebControls.RadioButtonList
-
-        '''<summary>
-        '''WeeklyDiv control.
-        '''</summary>
-        Protected WithEvents WeeklyDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
-        '''<summary>
-        '''DayOfMonth control.
-        '''</summary>
-        Protected WithEvents DayOfMonth As Global.System.Web.UI.WebControls.RadioButtonList
-
-        '''<summary>
-        '''MonthlyDiv control.
-        '''</summary>
-        Protected WithEvents MonthlyDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
         <DebuggerNonUserCode>
         Private Sub __BuildControl__control189(ByVal __ctrl As ListItemCollection)
             Dim item1 As ListItem = Me.__BuildControl__control190()

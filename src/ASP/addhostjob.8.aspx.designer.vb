@@ -5,10 +5,24 @@ Option Explicit On
 Namespace ASP
 Partial Public Class hosts_addhostjob_aspx
     Inherits Global.hosts_addhostjob
+    Implements System.Web.SessionState.IRequiresSessionState
 
     Private Shared __stringResource As Object
 
     Private Shared __fileDependencies As Object
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Public Sub New()
+        MyBase.New()
+        Me.AppRelativeVirtualPath = "~/hosts/addhostjob.aspx"
+    End Sub
+
+    ' AutoEventWireup="false": Page_Load is wired by its Handles clause only.
+    Protected Overrides ReadOnly Property SupportAutoEvents() As Boolean
+        Get
+            Return False
+        End Get
+    End Property
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Sub __BuildControlTree(ByVal __ctrl As hosts_addhostjob_aspx)
@@ -49,6 +63,11 @@ Partial Public Class hosts_addhostjob_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Public Overrides Sub ProcessRequest(ByVal context As System.Web.HttpContext)
         MyBase.ProcessRequest(context)
+    End Sub
+
+    ' Feeds Visual Studio's Page Inspector, which is not on these machines: the trace data goes nowhere.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __PageInspector_SetTraceData(ByVal ParamArray traceData As Object())
     End Sub
 
 End Class
