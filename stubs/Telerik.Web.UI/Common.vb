@@ -73,12 +73,18 @@ Namespace Telerik.Web.UI
         End Sub
     End Class
 
-    ''' <summary>Renders the client function the page uses to open windows, and its children.</summary>
+    ''' <summary>
+    ''' The page's ScriptManager (scripts registered through ScriptManager render through it), with full
+    ''' postbacks; it also renders the client function the page uses to open windows.
+    ''' </summary>
     Public Class RadScriptManager
-        Inherits Control
+        Inherits ScriptManager
 
-        Public Property AsyncPostBackTimeout As Integer
         Public Property EnableScriptCombine As Boolean = True
+
+        Public Sub New()
+            EnablePartialRendering = False
+        End Sub
 
         Protected Overrides Sub Render(w As HtmlTextWriter)
             w.Write("<script type=""text/javascript"">" &
