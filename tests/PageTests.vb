@@ -59,6 +59,21 @@ Public Class PageTests
     End Sub
 
     <Fact>
+    Public Sub EveryScriptAndImageThePageLoadsIsServed()
+        Dim browser As Browser = AddOU(OpenSignedIn(), "ou=Desktops,dc=corp")
+        Dim sources = Regex.Matches(browser.Html, "<(?:script|img)\b[^>]*\ssrc=""([^""]+)""").Cast(Of Match)().Select(Function(found) Net.WebUtility.HtmlDecode(found.Groups(1).Value)).ToList()
+
+        Assert.Contains("/App_JScript/jquery-3.4.1.min.js", sources)
+        Assert.Contains("../images/black-reporting-16.png", sources)
+        Assert.Contains("../images/black-delete-16.png", sources)
+        For Each source As String In sources
+            Dim asset As Browser = New Browser().Open(New Uri(New Uri(Browser.SiteUrl + PagePath), source).PathAndQuery)
+            Assert.True(asset.Status = Net.HttpStatusCode.OK, source)
+            If source.Contains("cs_library") Then Assert.Contains("function OpenPrivilegedAccountWarningWindow()", asset.Html)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub WithoutSignInTheRequestGoesToSignIn()
         Dim browser As Browser = New Browser().Open(PagePath)
 
