@@ -156,12 +156,20 @@ Namespace Telerik.Web.UI
 
         Protected Overrides Sub RenderContents(w As HtmlTextWriter)
             If CheckBoxes Then
-                If EmptyMessage <> "" AndAlso CheckedItems.Count = 0 Then
-                    w.RenderBeginTag(HtmlTextWriterTag.Span)
-                    w.WriteEncodedText(EmptyMessage)
-                    w.RenderEndTag()
-                    w.WriteBreak()
-                End If
+                ' A drop-down: the summary shows the ticked items (or EmptyMessage); the list opens over the page.
+                w.RenderBeginTag("details")
+                w.AddStyleAttribute(HtmlTextWriterStyle.Cursor, "pointer")
+                w.RenderBeginTag("summary")
+                w.WriteEncodedText(If(CheckedItems.Count = 0, EmptyMessage, String.Join(", ", CheckedItems.Select(Function(i) i.Text))))
+                w.RenderEndTag()
+                w.AddStyleAttribute(HtmlTextWriterStyle.Position, "absolute")
+                w.AddStyleAttribute(HtmlTextWriterStyle.ZIndex, "10")
+                w.AddStyleAttribute(HtmlTextWriterStyle.BackgroundColor, "white")
+                w.AddStyleAttribute("border", "1px solid #c1c1c1")
+                w.AddStyleAttribute(HtmlTextWriterStyle.Padding, "4px")
+                If Not MaxHeight.IsEmpty Then w.AddStyleAttribute("max-height", MaxHeight.ToString())
+                w.AddStyleAttribute(HtmlTextWriterStyle.OverflowY, "auto")
+                w.RenderBeginTag(HtmlTextWriterTag.Div)
                 For Each item In Items
                     If item.ToolTip <> "" Then w.AddAttribute(HtmlTextWriterAttribute.Title, item.ToolTip)
                     w.RenderBeginTag(HtmlTextWriterTag.Label)
@@ -175,6 +183,8 @@ Namespace Telerik.Web.UI
                     w.RenderEndTag()
                     w.WriteBreak()
                 Next
+                w.RenderEndTag()
+                w.RenderEndTag()
             Else
                 If EmptyMessage <> "" AndAlso SelectedIndex < 0 Then RenderOption(w, EmptyMessage, "", True, "")
                 For Each item In Items

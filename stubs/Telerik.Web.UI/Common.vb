@@ -1,6 +1,8 @@
 ' Stand-in for Telerik.Web.UI: shared pieces, containers, ajax, script manager and date picker.
 ' Written for this project from the page's calls; plain HTML and real postbacks, not the vendor's code.
 
+<Assembly: WebResource("Telerik.Web.UI.Skins.Metro.Common.radActionsSprite.png", "image/png")>
+
 Namespace Telerik.Web
     Public NotInheritable Class SkinRegistrar
         Public Shared Function GetWebResourceUrl(page As Page, type As Type, name As String) As String

@@ -98,6 +98,9 @@ Namespace Telerik.Web.UI
         End Sub
 
         Private Sub RenderItems(w As HtmlTextWriter, list As RadMenuItemCollection, path As String)
+            w.AddStyleAttribute(HtmlTextWriterStyle.ListStyleType, "none")
+            w.AddStyleAttribute(HtmlTextWriterStyle.Margin, "0")
+            w.AddStyleAttribute(HtmlTextWriterStyle.Padding, If(path = "", "0", "0 0 0 12px"))
             w.RenderBeginTag(HtmlTextWriterTag.Ul)
             For i = 0 To list.Count - 1
                 Dim item = list(i)
