@@ -59,13 +59,15 @@ Public Class PageTests
     End Sub
 
     <Fact>
-    Public Sub EveryScriptAndImageThePageLoadsIsServed()
+    Public Sub EveryScriptImageAndStylesheetThePageLoadsIsServed()
         Dim browser As Browser = AddOU(OpenSignedIn(), "ou=Desktops,dc=corp")
-        Dim sources = Regex.Matches(browser.Html, "<(?:script|img)\b[^>]*\ssrc=""([^""]+)""").Cast(Of Match)().Select(Function(found) Net.WebUtility.HtmlDecode(found.Groups(1).Value)).ToList()
+        Dim sources = Regex.Matches(browser.Html, "<(?:script|img)\b[^>]*\ssrc=""([^""]+)""|<link\b[^>]*\shref=""([^""]+)""").Cast(Of Match)().
+            Select(Function(found) Net.WebUtility.HtmlDecode(found.Groups(1).Value + found.Groups(2).Value)).ToList()
 
         Assert.Contains("/App_JScript/jquery-3.4.1.min.js", sources)
         Assert.Contains("../images/black-reporting-16.png", sources)
         Assert.Contains("../images/black-delete-16.png", sources)
+        Assert.Contains("../App_Themes/Menu.Metro.css", sources)
         For Each source As String In sources
             Dim asset As Browser = New Browser().Open(New Uri(New Uri(Browser.SiteUrl + PagePath), source).PathAndQuery)
             Assert.True(asset.Status = Net.HttpStatusCode.OK, source)
