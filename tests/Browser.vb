@@ -19,8 +19,8 @@ Public Class Browser
     ''' <summary>Where the last response redirected to, or Nothing.</summary>
     Public Location As String
 
-    Public Sub New()
-        client = New HttpClient(New HttpClientHandler With {.CookieContainer = New CookieContainer, .AllowAutoRedirect = False}) With {.BaseAddress = New Uri(SiteUrl)}
+    Public Sub New(Optional ByVal site As String = Nothing)
+        client = New HttpClient(New HttpClientHandler With {.CookieContainer = New CookieContainer, .AllowAutoRedirect = False}) With {.BaseAddress = New Uri(If(site, SiteUrl))}
         client.DefaultRequestHeaders.UserAgent.ParseAdd("Mozilla/5.0 (X11; Linux x86_64) AppleWebKit/537.36 (KHTML, like Gecko) Chrome/120.0 Safari/537.36")
     End Sub
 

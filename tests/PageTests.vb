@@ -1,4 +1,3 @@
-Imports System.IO
 Imports System.Text.RegularExpressions
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -83,32 +82,14 @@ Public Class PageTests
         Assert.DoesNotContain("HiddenGUID", browser.Html)
     End Sub
 
-    ''' <summary>
-    ''' Writes the site's web.config and waits for the site to restart with it, which ends the sessions
-    ''' that it held.
-    ''' </summary>
-    Private Shared Sub ChangeSettings(ByVal config As String, ByVal text As String)
-        Dim before As Browser = OpenSignedIn()
-        File.WriteAllText(config, text)
-        For attempt As Integer = 1 To 60
-            If before.Open(PagePath).Location IsNot Nothing Then Return
-            Threading.Thread.Sleep(500)
-        Next
-    End Sub
-
     <Fact>
     Public Sub APassiveNodeCannotSave()
-        Dim config As String = Path.Combine(Environment.GetEnvironmentVariable("SITE_ROOT"), "web.config")
-        Dim original As String = File.ReadAllText(config)
-        Try
-            ChangeSettings(config, original.Replace("key=""PassiveNode"" value=""False""", "key=""PassiveNode"" value=""True"""))
-            Dim save As String = OpenSignedIn().Element("SaveButton")
+        Dim browser As Browser = New Browser(Environment.GetEnvironmentVariable("PASSIVE_SITE_URL")).Open(PagePath)
+        browser.SignIn("alice")
+        Dim save As String = browser.Open(PagePath).Element("SaveButton")
 
-            Assert.Contains("stLink2_Disabled", save)
-            Assert.Null(Browser.Attribute(save, "href"))
-        Finally
-            ChangeSettings(config, original)
-        End Try
+        Assert.Contains("stLink2_Disabled", save)
+        Assert.Null(Browser.Attribute(save, "href"))
     End Sub
 
     <Fact>
