@@ -44,8 +44,8 @@ Public Class PageTests
         Dim browser As Browser = OpenSignedIn()
         Dim chosen As String = Nothing
 
-        Assert.Contains("value=""Windows 10""", browser.Element("OperatingSystems") & browser.Html)
-        Assert.Contains("value=""Ubuntu""", browser.Html)
+        Assert.Contains("name=""OperatingSystems"" value=""Windows 10""", browser.Html)
+        Assert.Contains("name=""OperatingSystems"" value=""Ubuntu""", browser.Html)
         Assert.Equal({"Internal", "Branch Office", "Data Centre"}, browser.Options("Sites", chosen))
         Assert.Equal("0", chosen)
         Assert.Equal({"corp.example.com", "lab.example.com"}, browser.Options("ADDomainComboBox", chosen))
