@@ -1,5 +1,6 @@
 ' Stand-in for Telerik.Web.UI: menu, tab strip and multi-page, written for this project from the page's calls;
-' not the vendor's code. The menu is a nested list of links that post back; the tabs switch page views in the browser.
+' not the vendor's code. The menu is a list of links that post back, its child groups opening on click; the tabs
+' switch page views in the browser.
 
 Namespace Telerik.Web.UI
     Public Delegate Sub RadMenuEventHandler(sender As Object, e As RadMenuEventArgs)
@@ -100,7 +101,15 @@ Namespace Telerik.Web.UI
         Private Sub RenderItems(w As HtmlTextWriter, list As RadMenuItemCollection, path As String)
             w.AddStyleAttribute(HtmlTextWriterStyle.ListStyleType, "none")
             w.AddStyleAttribute(HtmlTextWriterStyle.Margin, "0")
-            w.AddStyleAttribute(HtmlTextWriterStyle.Padding, If(path = "", "0", "0 0 0 12px"))
+            w.AddStyleAttribute(HtmlTextWriterStyle.Padding, If(path = "", "0", "4px"))
+            If path <> "" Then
+                ' A child group opens over the page when its parent item is clicked.
+                w.AddStyleAttribute(HtmlTextWriterStyle.Display, "none")
+                w.AddStyleAttribute(HtmlTextWriterStyle.Position, "absolute")
+                w.AddStyleAttribute(HtmlTextWriterStyle.ZIndex, "10")
+                w.AddStyleAttribute(HtmlTextWriterStyle.BackgroundColor, "white")
+                w.AddStyleAttribute("border", "1px solid #c1c1c1")
+            End If
             w.RenderBeginTag(HtmlTextWriterTag.Ul)
             For i = 0 To list.Count - 1
                 Dim item = list(i)
@@ -109,7 +118,9 @@ Namespace Telerik.Web.UI
                 w.RenderBeginTag(HtmlTextWriterTag.Li)
                 w.AddAttribute(HtmlTextWriterAttribute.Href, "#")
                 w.AddAttribute(HtmlTextWriterAttribute.Onclick,
-                    If(item.PostBack, Page.ClientScript.GetPostBackEventReference(Me, itemPath) & ";", "") & "return false;")
+                    If(item.PostBack, Page.ClientScript.GetPostBackEventReference(Me, itemPath) & ";", "") &
+                    If(item.Items.Count > 0, "var g=this.parentNode.getElementsByTagName('ul')[0];g.style.display=g.style.display=='none'?'block':'none';", "") &
+                    "return false;")
                 w.RenderBeginTag(HtmlTextWriterTag.A)
                 If item.ImageUrl <> "" Then
                     w.AddAttribute(HtmlTextWriterAttribute.Src, ResolveClientUrl(item.ImageUrl))
