@@ -406,10 +406,9 @@ Public Class hosts_addhostjob
                     dtCurrent = GetLastDayOfMonth(currentMonth, currentYear)
                 End If
                 dt = dtCurrent.AddHours(DiscoveryHour.SelectedValue).AddMinutes(DiscoveryMinute.SelectedValue)
-                ' AddMonths keeps the day number where the next month has it. Otherwise it clamps
-                ' to that month's last day, so the 31st moved into a 30-day month becomes the
-                ' 30th.
-                If dt < Passwordstate.Common.GetCurrentDateTime Then dt = dt.AddMonths(1)
+                ' Next month's run is on the chosen day, or on that month's last day where it is
+                ' shorter; DateSerial rolls month 13 into the next year.
+                If dt < Passwordstate.Common.GetCurrentDateTime Then dt = DateSerial(currentYear, currentMonth + 1, Math.Min(CInt(DayOfMonth.SelectedValue), GetLastDayOfMonth(currentMonth + 1, currentYear).Day)).AddHours(DiscoveryHour.SelectedValue).AddMinutes(DiscoveryMinute.SelectedValue)
             End If
         End If
         dtReturn = dt
