@@ -98,7 +98,7 @@ Public Class hosts_addhostjob
             QuerySites()
             QueryPrivilegedAccounts()
             QueryADDomains()
-            ShowHideUOLookup()
+            ShowHideOULookup()
             JobName.Focus()
 
         End If
@@ -121,7 +121,7 @@ Public Class hosts_addhostjob
         Next
 
         ' "Internal" goes in at index 0 after the real sites, so it comes first and is selected by
-        ' default. Its value "0" is the one that ShowHideUOLookup tests.
+        ' default. Its value "0" is the one that ShowHideOULookup tests.
         Dim internalItem As New RadComboBoxItem()
         internalItem.Text = "Internal"
         internalItem.Value = "0"
@@ -139,16 +139,12 @@ Public Class hosts_addhostjob
 
     Sub QueryOperatingSystems()
 
-        Dim strOperatingSystem As String = ""
         Dim count As Integer = 0
-        Dim dtOperatingSystems As New DataTable
-        Dim strDefaultSite As String = ""
-
-        dtOperatingSystems = QueryWindowsLinuxOperatingSystems()
+        Dim dtOperatingSystems As DataTable = QueryWindowsLinuxOperatingSystems()
 
         If dtOperatingSystems.Rows.Count = 0 Then
 
-            HttpContext.Current.Session("FunctionCall") = "Page = " + Page.Request.Url.AbsolutePath + ", Method = " + System.Reflection.MethodBase.GetCurrentMethod().Name.ToString()
+            HttpContext.Current.Session("FunctionCall") = "Page = " + Page.Request.Url.AbsolutePath + ", Method = " + System.Reflection.MethodBase.GetCurrentMethod().Name
             ' Passing False for endResponse lets this method and the rest of Page_Load keep
             ' running after the redirect is queued.
             Response.Redirect("/error/recordnotfound.aspx", False)
@@ -174,7 +170,7 @@ Public Class hosts_addhostjob
         PrivilegedAccountCredential.Items.Clear()
         QueryADDomains()
         QueryPrivilegedAccounts()
-        ShowHideUOLookup()
+        ShowHideOULookup()
 
         If Sites.SelectedItem.Attributes("MaintenanceStart") <> "" Then 'If there is a maintenance window, show it on the screen.
             MaintenanceWindowDiv.Visible = True
@@ -188,15 +184,11 @@ Public Class hosts_addhostjob
 
     Sub QueryADDomains()
 
-        Dim strDomainName As String = ""
         Dim count As Integer = 0
-        Dim dtDomains As New DataTable
         Dim strDefaultDomainID As String = ""
-        Dim strSelectedSiteID As String = ""
+        Dim strSelectedSiteID As String = Sites.SelectedValue
 
-        strSelectedSiteID = Sites.SelectedValue
-
-        dtDomains = Passwordstate.ActiveDirectory.QueryADDomains("", "", "")
+        Dim dtDomains As DataTable = Passwordstate.ActiveDirectory.QueryADDomains("", "", "")
 
         If dtDomains.Rows.Count = 0 Then
             ' With the default endResponse, this redirect ends the request at once, so later
@@ -257,7 +249,7 @@ Public Class hosts_addhostjob
 
     End Sub
 
-    Sub ShowHideUOLookup()
+    Sub ShowHideOULookup()
         If Sites.SelectedValue = "0" Then
             LookupButton.Visible = True
         Else
@@ -267,10 +259,8 @@ Public Class hosts_addhostjob
 
     Sub QueryPrivilegedAccounts()
 
-        Dim strSite As String = ""
+        Dim strSite As String = Sites.SelectedValue
         Dim item As RadComboBoxItem
-
-        strSite = Sites.SelectedValue
 
         Dim dtAccounts As DataTable = QueryUserAccessToPrivilegedAccounts(Session("UserID"), True, False)
 
@@ -304,8 +294,7 @@ Public Class hosts_addhostjob
         ' When the site has no accessible credentials, a warning window is opened on the client.
         If count = 0 Then
 
-            Dim strScript As String = "OpenPrivilegedAccountWarningWindow();"
-            ScriptManager.RegisterStartupScript(Me, Me.GetType(), "JavaScript", strScript.ToString(), True)
+            ScriptManager.RegisterStartupScript(Me, Me.GetType(), "JavaScript", "OpenPrivilegedAccountWarningWindow();", True)
 
         End If
 
@@ -323,9 +312,7 @@ Public Class hosts_addhostjob
 
         Else
 
-            Dim intCheckedItemsCount As Integer = OperatingSystems.CheckedItems.Count
-
-            If intCheckedItemsCount = 0 Then
+            If OperatingSystems.CheckedItems.Count = 0 Then
                 Me.RadAjaxManager1.Alert("You must first select one or more Operating Systems to discover.")
             Else
                 If RadGrid1.MasterTableView.Items.Count = 0 Then
@@ -344,8 +331,7 @@ Public Class hosts_addhostjob
 
                     Dim dtNextAgentSchedule As DateTime = GetNextAgentSchedule()
 
-                    Dim intDiscoveryJobID As Integer = 0
-                    intDiscoveryJobID = AddHostDiscoveryJob(JobName.Text, JobDescription.Text, ADDomainComboBox.SelectedValue, DiscoveryHour.SelectedValue, DiscoveryMinute.SelectedValue, Interval.SelectedValue, DayOfWeek.SelectedValue, DayOfMonth.SelectedValue, Raddatepicker1.DbSelectedDate, strOperatingSystem, PrivilegedAccountCredential.SelectedValue, HiddenGUID.Text, PopulateTagWithOU.SelectedValue, SimulationMode.Checked, RemoteConnectionType.SelectedValue, RemoteConnectionPortNumber.Text, HostNotFound.SelectedValue, Sites.SelectedValue, dtNextAgentSchedule)
+                    AddHostDiscoveryJob(JobName.Text, JobDescription.Text, ADDomainComboBox.SelectedValue, DiscoveryHour.SelectedValue, DiscoveryMinute.SelectedValue, Interval.SelectedValue, DayOfWeek.SelectedValue, DayOfMonth.SelectedValue, Raddatepicker1.DbSelectedDate, strOperatingSystem, PrivilegedAccountCredential.SelectedValue, HiddenGUID.Text, PopulateTagWithOU.SelectedValue, SimulationMode.Checked, RemoteConnectionType.SelectedValue, RemoteConnectionPortNumber.Text, HostNotFound.SelectedValue, Sites.SelectedValue, dtNextAgentSchedule)
 
                     ' This clears the OU rows kept under this page's GUID. It runs after
                     ' AddHostDiscoveryJob, which is passed the same GUID; moving it earlier would
@@ -367,7 +353,6 @@ Public Class hosts_addhostjob
     Public Function GetNextAgentSchedule() As DateTime
         Dim dtCurrent As DateTime = Passwordstate.Common.GetCurrentDateTime.Date
         Dim dt As DateTime
-        Dim dtReturn As DateTime
 
         If Interval.SelectedValue = "D" Then
             dt = dtCurrent.AddHours(DiscoveryHour.SelectedValue).AddMinutes(DiscoveryMinute.SelectedValue)
@@ -393,12 +378,10 @@ Public Class hosts_addhostjob
                 If dt < Passwordstate.Common.GetCurrentDateTime Then dt = GetLastDayOfMonth(currentMonth + 1, currentYear).AddHours(DiscoveryHour.SelectedValue).AddMinutes(DiscoveryMinute.SelectedValue)
             Else
                 ' need to check if the date exists yet
-                Dim strDate As String = currentYear.ToString + "-" + currentMonth.ToString + "-" + DayOfMonth.SelectedValue.ToString
-                Dim dateValid As Boolean = False
+                Dim strDate As String = currentYear.ToString + "-" + currentMonth.ToString + "-" + DayOfMonth.SelectedValue
                 ' Days past the month's end, such as 31 in a 30-day month, fail IsDate and fall
                 ' back to the last day of the month.
-                dateValid = IsDate(strDate)
-                If dateValid Then
+                If IsDate(strDate) Then
                     ' The year-month-day string is turned into a date by Visual Basic's implicit
                     ' conversion, in the same form that IsDate just accepted.
                     dtCurrent = currentYear & "-" & currentMonth & "-" & DayOfMonth.SelectedValue
@@ -411,9 +394,8 @@ Public Class hosts_addhostjob
                 If dt < Passwordstate.Common.GetCurrentDateTime Then dt = DateSerial(currentYear, currentMonth + 1, Math.Min(CInt(DayOfMonth.SelectedValue), GetLastDayOfMonth(currentMonth + 1, currentYear).Day)).AddHours(DiscoveryHour.SelectedValue).AddMinutes(DiscoveryMinute.SelectedValue)
             End If
         End If
-        dtReturn = dt
 
-        Return dtReturn
+        Return dt
 
     End Function
 
@@ -432,7 +414,7 @@ Public Class hosts_addhostjob
 
     Protected Sub RadMenu1_ItemClick(sender As Object, e As RadMenuEventArgs)
 
-        Dim strMenuValue As String = e.Item.Value.ToString()
+        Dim strMenuValue As String = e.Item.Value
         ' ItemDataBound sets this value to the bare OUID, so element 0 of the split is the whole
         ' OUID.
         Dim strValues() As String = strMenuValue.Split("¿")
@@ -479,9 +461,9 @@ Public Class hosts_addhostjob
         Dim editedItem As GridDataItem = DirectCast(RecurseChildOUCheckBox.NamingContainer, GridDataItem)
         Dim IsChecked As Boolean = RecurseChildOUCheckBox.Checked
 
-        Dim hostID As String = editedItem.GetDataKeyValue("OUID").ToString()
+        Dim ouID As String = editedItem.GetDataKeyValue("OUID").ToString()
 
-        UpdateDiscoveryJobRecurseChildOUs(hostID, IsChecked.ToString())
+        UpdateDiscoveryJobRecurseChildOUs(ouID, IsChecked.ToString())
 
         RadGrid1.Rebind()
 

@@ -56,8 +56,7 @@ Partial Public Class hosts_addhostjob_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Public Overrides Function GetTypeHashCode() As Integer
-        Dim hashCode As Integer = -783573922
-        Return hashCode
+        Return -783573922
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
@@ -80,8 +79,7 @@ Friend Class FastObjectFactory_app_web_addhostjob_aspx_a65bc20a
     End Sub
 
     Public Shared Function Create_ASP_hosts_addhostjob_aspx() As Object
-        Dim page As Object = New ASP.hosts_addhostjob_aspx()
-        Return page
+        Return New ASP.hosts_addhostjob_aspx()
     End Function
 
 End Class
